@@ -49,7 +49,9 @@ Public Class frmSupport
         Dim i As FileInfo
         For Each i In list1
 
-            img = Image.FromFile(i.FullName).GetThumbnailImage(ImageList1.ImageSize.Width, ImageList1.ImageSize.Height, Nothing, Nothing)
+            Using full As Image = Image.FromFile(i.FullName)
+                img = full.GetThumbnailImage(ImageList1.ImageSize.Width, ImageList1.ImageSize.Height, Nothing, Nothing)
+            End Using
             ' This tag is the key for the note file. For example, "Plot (2).jpg" becomes "PLOT
             ' (2)". Only an upper-cased ".JPG" is stripped here, and the upper-casing comes first,
             ' so any case of the extension works.
@@ -64,9 +66,8 @@ Public Class frmSupport
             LstPick.Items.Add(img.Tag.Replace(")", "").Replace("(", "").Replace("]", "").Replace("[", ""), ImageList1.Images.Count - 1).Tag = img.Tag
         Next
 
-        ' This raises an exception when the folder has no .jpg files. Selecting the first item
-        ' fires ItemSelectionChanged, so its note shows at startup.
-        LstPick.Items(0).Selected = True
+        ' Selecting the first item fires ItemSelectionChanged, so its note shows at startup.
+        If LstPick.Items.Count > 0 Then LstPick.Items(0).Selected = True
     End Sub
 
     Private Function CompareByFilename(ByVal x As FileInfo, ByVal y As FileInfo) As Integer
