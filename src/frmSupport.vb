@@ -201,9 +201,9 @@ Public Class frmSupport
     End Sub
 
     Private Sub AASHTOWebsiteToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AASHTOWebsiteToolStripMenuItem.Click
-            Dim myWebsite As String = "http://www.transportation.org"
-            Process.Start("explorer.exe", myWebsite)
-            Me.Close()
+        Dim myWebsite As String = "http://www.transportation.org"
+        Process.Start("explorer.exe", myWebsite)
+        Me.Close()
 
     End Sub
 
@@ -310,7 +310,7 @@ Public Class frmSupport
 
     Private Sub CADDWebSiteToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CADDWebSiteToolStripMenuItem.Click
         Dim myWebsite As String = "https://www.state-roads.example/cadd/"
-        Process.Start("explorer.exe", MyWebsite)
+        Process.Start("explorer.exe", myWebsite)
         Me.Close()
 
 
