@@ -32,33 +32,33 @@ Public Class frmSupport
 
 
         ' Built from the executable's own path, so Parent is the folder that holds the exe.
-        Dim thisdirectory = New DirectoryInfo(Application.ExecutablePath)
-        ExePath = thisdirectory.Parent.FullName
-        Dim RootPath As String = thisdirectory.Root.FullName
+        Dim thisExe = New DirectoryInfo(Application.ExecutablePath)
+        ExePath = thisExe.Parent.FullName
+        Dim RootPath As String = thisExe.Root.FullName
 
-        Dim list1 As New List(Of FileInfo)
+        Dim photos As New List(Of FileInfo)
         ' A three-letter extension pattern also matches longer extensions that begin with jpg.
         ' Windows matches the pattern without regard to case.
-        For Each fi In thisdirectory.Parent.GetFiles("*.jpg")
-            list1.Add(fi)
+        For Each fi In thisExe.Parent.GetFiles("*.jpg")
+            photos.Add(fi)
         Next
         ' Gallery order follows a culture-aware comparison of the file names, not file dates.
-        list1.Sort(AddressOf CompareByFilename)
+        photos.Sort(AddressOf CompareByFilename)
 
         Dim img As Image
-        Dim i As FileInfo
-        For Each i In list1
+        Dim photo As FileInfo
+        For Each photo In photos
 
-            Using full As Image = Image.FromFile(i.FullName)
+            Using full As Image = Image.FromFile(photo.FullName)
                 img = full.GetThumbnailImage(ImageList1.ImageSize.Width, ImageList1.ImageSize.Height, Nothing, Nothing)
             End Using
             ' This tag is the key for the note file. For example, "Plot (2).jpg" becomes "PLOT
             ' (2)". Only an upper-cased ".JPG" is stripped here, and the upper-casing comes first,
             ' so any case of the extension works.
-            img.Tag = (i.Name).ToUpper.Replace(".JPG", "")
+            img.Tag = photo.Name.ToUpper.Replace(".JPG", "")
             ' This Replace is case-sensitive, so a file named "A.JPG" keeps its extension in the
             ' image key.
-            ImageList1.Images.Add(i.Name.Replace(".jpg", ""), img)
+            ImageList1.Images.Add(photo.Name.Replace(".jpg", ""), img)
 
             ' The label drops brackets ("PLOT (2)" shows as "PLOT 2"). The item Tag keeps them so
             ' the note file name still matches. Count - 1 points at the thumbnail that was just
@@ -78,7 +78,7 @@ Public Class frmSupport
     ''' The handler also runs when an item is deselected, because e.IsSelected is not checked. With
     ''' MultiSelect off, the new item's selection arrives last, so its note is the one that stays.
     ''' </summary>
-    Private Sub LstPicks_ItemSelectionChanged(sender As Object, e As ListViewItemSelectionChangedEventArgs) Handles LstPick.ItemSelectionChanged
+    Private Sub LstPick_ItemSelectionChanged(sender As Object, e As ListViewItemSelectionChangedEventArgs) Handles LstPick.ItemSelectionChanged
         RichTextBox1.Clear()
 
         ' The path is the exe folder plus the item's tag, for example "PLOT (2).info". When no
@@ -126,8 +126,8 @@ Public Class frmSupport
         ' The path is lower-cased first because Replace is case-sensitive. For example,
         ' "C:\Tools\Apps\Staff" becomes "c:\tools\". Every occurrence of the text is removed, not
         ' only the last one.
-        Dim Mywebsite As String = ExePath.ToLower.Replace("apps\staff", "")
-        Process.Start("explorer.exe", Mywebsite)
+        Dim MyFolder As String = ExePath.ToLower.Replace("apps\staff", "")
+        Process.Start("explorer.exe", MyFolder)
         Me.Close()
     End Sub
 
