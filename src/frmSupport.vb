@@ -1,6 +1,4 @@
 Imports System.IO
-Imports System.Runtime.InteropServices
-Imports System.Drawing.Imaging
 
 ''' ************************************************************
 ''' * DECLARATIONS
@@ -34,7 +32,6 @@ Public Class frmSupport
         ' Built from the executable's own path, so Parent is the folder that holds the exe.
         Dim thisExe = New DirectoryInfo(Application.ExecutablePath)
         ExePath = thisExe.Parent.FullName
-        Dim RootPath As String = thisExe.Root.FullName
 
         Dim photos As New List(Of FileInfo)
         ' A three-letter extension pattern also matches longer extensions that begin with jpg.
